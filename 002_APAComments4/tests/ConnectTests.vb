@@ -1,0 +1,68 @@
+Imports System.Drawing
+Imports System.IO
+Imports Xunit
+
+Public Class ConnectTests
+    <Fact>
+    Public Sub LoadsDisabledByItsEndDate()
+        Dim word As Host = Start.Word()
+        Assert.False(word.Enabled(word.Find("Comment")))
+        Assert.True(word.Enabled(word.Find("SwitchedOff")))
+        Assert.False(word.Click("Comment"))
+        Assert.Empty(word.App.CommentList)
+    End Sub
+
+    <Fact>
+    Public Sub BlankCommentOnTheSelection()
+        Dim word As Host = Start.Word()
+        word.SelectText("The Title")
+        word.Callback("Comment", word.Control(word.Find("Comment")))
+        Dim comment = Assert.Single(word.App.CommentList)
+        Assert.Equal("The Title", Paper.Substring(comment.Scope.Start, comment.Scope.End - comment.Scope.Start))
+        Assert.Equal("", comment.Text)
+        Assert.Equal(Paper, word.App.Paper)
+    End Sub
+
+    <Fact>
+    Public Sub PlaceholderImageLoads()
+        Dim word As Host = Start.Word()
+        Dim image As Bitmap = word.Callback(word.Ribbon.@loadImage, word.Find("GeneralGroup").@image)
+        Assert.Equal(32, image.Width)
+    End Sub
+
+    <Fact>
+    Public Sub SavedCommentIsInsertedFromTheMenu()
+        Start.Word()
+        Directory.CreateDirectory(Folder)
+        File.WriteAllText(Path.Combine(Folder, "CustomComments.txt"), "Cite" & vbTab & "Citation needed here.")
+        Dim word As Host = Start.Word(keepFolder:=True)
+        Dim saved As XElement = word.Find("CustomComment0")
+        Assert.Equal("Cite", saved.@label)
+        word.SelectText("Jane Doe")
+        word.Callback(saved.@onAction, word.Control(saved))
+        Assert.Equal("Citation needed here.", Assert.Single(word.App.CommentList).Text)
+        Assert.Equal(Paper, word.App.Paper)
+    End Sub
+End Class
+
+Public Class TrialTests
+    <Fact>
+    Public Sub FirstTrialRunWritesTheEndAndLaterRunsReadIt()
+        Dim addIn As ConnectAPA41 = Start.Word().AddIn
+        addIn.ValidatebyFile()
+        Dim stored As New DateTime(CLng(File.ReadAllLines(Path.Combine(Folder, "GradeAssist41.txt"))(0)))
+        Assert.InRange(stored - DateTime.Now, TimeSpan.FromDays(13.9), TimeSpan.FromDays(14))
+        Assert.False(addIn.EnableButton(Nothing))
+        addIn.ValidatebyFile()
+        Assert.True(addIn.EnableButton(Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub PassedTrialTicksSwitchItOff()
+        Dim addIn As ConnectAPA41 = Start.Word().AddIn
+        Directory.CreateDirectory(Folder)
+        File.WriteAllText(Path.Combine(Folder, "GradeAssist41.txt"), DateTime.Now.AddDays(-1).Ticks.ToString())
+        addIn.ValidatebyFile()
+        Assert.False(addIn.EnableButton(Nothing))
+    End Sub
+End Class
