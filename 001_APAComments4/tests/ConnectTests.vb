@@ -36,7 +36,7 @@ Public Class SavedCommentTests
         Dim word As Host = Start.Word()
         EditComments(word, Sub(dialog)
                                dialog.Controls("LabelBox").Text = "Cite"
-                               dialog.Controls("TextBox").Text = "Citation needed here."
+                               dialog.Controls("CommentBox").Text = "Citation needed here."
                                Press(dialog, "Add")
                                Press(dialog, "OK")
                            End Sub)
