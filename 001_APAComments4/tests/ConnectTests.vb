@@ -23,6 +23,22 @@ Public Class ConnectTests
     End Sub
 
     <Fact>
+    Public Sub FeedbackCommentIsTypedIntoTheNewComment()
+        Dim word As Host = Start.Word()
+        word.SelectText("The Title Of My Paper")
+        Assert.True(word.Click("TitleLength"))
+        Dim comment = Assert.Single(word.App.CommentList)
+        Assert.Equal("The Title Of My Paper", Paper.Substring(comment.Scope.Start, comment.Scope.End - comment.Scope.Start))
+        Assert.Equal("The title should be 12 words or less (Chapter 2, 2.01, p. 23) (Figure 2.1, p. 41).", comment.Text)
+        Assert.Equal(Paper, word.App.Paper)
+    End Sub
+
+    <Fact>
+    Public Sub EveryCallbackIsNamedByTheRibbon()
+        AssertEveryCallbackIsNamed()
+    End Sub
+
+    <Fact>
     Public Sub PlaceholderImageLoads()
         Dim word As Host = Start.Word()
         Dim image As Bitmap = word.Callback(word.Ribbon.@loadImage, word.Find("GeneralGroup").@image)

@@ -13,9 +13,14 @@ Module Start
         End Get
     End Property
 
-    Public Function Word(Optional keepFolder As Boolean = False) As Host
+    ''' <summary>Starts the part, with the saved comments given as the store's lines, if any.</summary>
+    Public Function Word(Optional keepFolder As Boolean = False, Optional saved As String = Nothing) As Host
         Xunit.Assert.StartsWith("/tmp/APAComments4.Tests/", Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments))
         If Not keepFolder AndAlso Directory.Exists(Folder) Then Directory.Delete(Folder, True)
+        If saved IsNot Nothing Then
+            Directory.CreateDirectory(Folder)
+            File.WriteAllText(Path.Combine(Folder, "CustomComments.txt"), saved)
+        End If
         Return New Host(GetType(ConnectAPA41).Assembly.Location, Paper)
     End Function
 
@@ -30,6 +35,23 @@ Module Start
             timer.Start()
             word.Click("EditComments")
         End Using
+    End Sub
+
+    ''' <summary>Fails when a callback the ribbon names is no method of ConnectAPA41, or when a
+    ''' Sub (control As IRibbonControl) of ConnectAPA41 is named by no control.</summary>
+    Public Sub AssertEveryCallbackIsNamed()
+        Dim word As Host = Start.Word(saved:="Cite" & vbTab & "Citation needed here.")
+        Dim named = word.Ribbon.DescendantsAndSelf().Concat(word.Content(word.Find("RootMenu")).Descendants()).
+            Attributes().Where(Function(a) a.Name.LocalName Like "on*" OrElse a.Name.LocalName Like "get*" OrElse
+                                   a.Name.LocalName = "loadImage").Select(Function(a) a.Value).ToList()
+        Dim methods = GetType(ConnectAPA41).GetMethods()
+        For Each name In named
+            Xunit.Assert.True(methods.Any(Function(m) m.Name = name), name & " is no method of ConnectAPA41.")
+        Next
+        For Each method In methods.Where(Function(m) m.ReturnType Is GetType(Void) AndAlso
+                                              m.GetParameters().Select(Function(p) p.ParameterType).SequenceEqual({GetType(Microsoft.Office.Core.IRibbonControl)}))
+            Xunit.Assert.True(named.Contains(method.Name), method.Name & " is named by no control.")
+        Next
     End Sub
 
     Public Sub Press(form As Form, button As String)

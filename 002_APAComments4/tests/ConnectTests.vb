@@ -23,6 +23,24 @@ Public Class ConnectTests
         Assert.Equal(Paper, word.App.Paper)
     End Sub
 
+    <Theory>
+    <InlineData("TitleLength", "The title should be 12 words or less (Chapter 2, 2.01, p. 23) (Figure 2.1, p. 41).")>
+    <InlineData("transitionComparsion", "Use a transitional expression that communicates comparison here (e.g., 'likewise, similarly, in the same way, in a like manner, etc.'). ")>
+    Public Sub FeedbackCommentIsAddedWithItsText(callback As String, text As String)
+        Dim word As Host = Start.Word()
+        word.SelectText("The Title Of My Paper")
+        word.Callback(callback, word.Control(word.Find(callback)))
+        Dim comment = Assert.Single(word.App.CommentList)
+        Assert.Equal("The Title Of My Paper", Paper.Substring(comment.Scope.Start, comment.Scope.End - comment.Scope.Start))
+        Assert.Equal(text, comment.Text)
+        Assert.Equal(Paper, word.App.Paper)
+    End Sub
+
+    <Fact>
+    Public Sub EveryCallbackIsNamedByTheRibbon()
+        AssertEveryCallbackIsNamed()
+    End Sub
+
     <Fact>
     Public Sub PlaceholderImageLoads()
         Dim word As Host = Start.Word()
@@ -32,10 +50,7 @@ Public Class ConnectTests
 
     <Fact>
     Public Sub SavedCommentIsInsertedFromTheMenu()
-        Start.Word()
-        Directory.CreateDirectory(Folder)
-        File.WriteAllText(Path.Combine(Folder, "CustomComments.txt"), "Cite" & vbTab & "Citation needed here.")
-        Dim word As Host = Start.Word(keepFolder:=True)
+        Dim word As Host = Start.Word(saved:="Cite" & vbTab & "Citation needed here.")
         Dim saved As XElement = word.Find("CustomComment0")
         Assert.Equal("Cite", saved.@label)
         word.SelectText("Jane Doe")
