@@ -16,10 +16,7 @@ Public Class ConnectTests
         Dim word As Host = Start.Word()
         word.SelectText("The Title")
         Assert.True(word.Click("Comment"))
-        Dim comment = Assert.Single(word.App.CommentList)
-        Assert.Equal("The Title", Paper.Substring(comment.Scope.Start, comment.Scope.End - comment.Scope.Start))
-        Assert.Equal("", comment.Text)
-        Assert.Equal(Paper, word.App.Paper)
+        AssertOneComment(word, "The Title", "")
     End Sub
 
     <Fact>
@@ -27,10 +24,7 @@ Public Class ConnectTests
         Dim word As Host = Start.Word()
         word.SelectText("The Title Of My Paper")
         Assert.True(word.Click("TitleLength"))
-        Dim comment = Assert.Single(word.App.CommentList)
-        Assert.Equal("The Title Of My Paper", Paper.Substring(comment.Scope.Start, comment.Scope.End - comment.Scope.Start))
-        Assert.Equal("The title should be 12 words or less (Chapter 2, 2.01, p. 23) (Figure 2.1, p. 41).", comment.Text)
-        Assert.Equal(Paper, word.App.Paper)
+        AssertOneComment(word, "The Title Of My Paper", "The title should be 12 words or less (Chapter 2, 2.01, p. 23) (Figure 2.1, p. 41).")
     End Sub
 
     <Fact>
@@ -62,8 +56,7 @@ Public Class SavedCommentTests
         Assert.Equal("Cite", nextSession.Find("CustomComment0").@label)
         nextSession.SelectText("Jane Doe")
         Assert.True(nextSession.Click("CustomComment0"))
-        Assert.Equal("Citation needed here.", Assert.Single(nextSession.App.CommentList).Text)
-        Assert.Equal(Paper, nextSession.App.Paper)
+        AssertOneComment(nextSession, "Jane Doe", "Citation needed here.")
     End Sub
 
     <Fact>

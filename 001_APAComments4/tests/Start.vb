@@ -54,6 +54,14 @@ Module Start
         Next
     End Sub
 
+    ''' <summary>Asserts one comment, anchored on the anchor with the text, and the paper as it was.</summary>
+    Public Sub AssertOneComment(word As Host, anchor As String, text As String)
+        Dim comment = Xunit.Assert.Single(word.App.CommentList)
+        Xunit.Assert.Equal(anchor, Paper.Substring(comment.Scope.Start, comment.Scope.End - comment.Scope.Start))
+        Xunit.Assert.Equal(text, comment.Text)
+        Xunit.Assert.Equal(Paper, word.App.Paper)
+    End Sub
+
     Public Sub Press(form As Form, button As String)
         CType(form.Controls(button), Button).PerformClick()
     End Sub

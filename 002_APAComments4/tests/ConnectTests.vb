@@ -17,10 +17,7 @@ Public Class ConnectTests
         Dim word As Host = Start.Word()
         word.SelectText("The Title")
         word.Callback("Comment", word.Control(word.Find("Comment")))
-        Dim comment = Assert.Single(word.App.CommentList)
-        Assert.Equal("The Title", Paper.Substring(comment.Scope.Start, comment.Scope.End - comment.Scope.Start))
-        Assert.Equal("", comment.Text)
-        Assert.Equal(Paper, word.App.Paper)
+        AssertOneComment(word, "The Title", "")
     End Sub
 
     <Theory>
@@ -30,10 +27,7 @@ Public Class ConnectTests
         Dim word As Host = Start.Word()
         word.SelectText("The Title Of My Paper")
         word.Callback(callback, word.Control(word.Find(callback)))
-        Dim comment = Assert.Single(word.App.CommentList)
-        Assert.Equal("The Title Of My Paper", Paper.Substring(comment.Scope.Start, comment.Scope.End - comment.Scope.Start))
-        Assert.Equal(text, comment.Text)
-        Assert.Equal(Paper, word.App.Paper)
+        AssertOneComment(word, "The Title Of My Paper", text)
     End Sub
 
     <Fact>
@@ -55,8 +49,7 @@ Public Class ConnectTests
         Assert.Equal("Cite", saved.@label)
         word.SelectText("Jane Doe")
         word.Callback(saved.@onAction, word.Control(saved))
-        Assert.Equal("Citation needed here.", Assert.Single(word.App.CommentList).Text)
-        Assert.Equal(Paper, word.App.Paper)
+        AssertOneComment(word, "Jane Doe", "Citation needed here.")
     End Sub
 End Class
 
