@@ -80,16 +80,6 @@ Public Class SavedCommentTests
 End Class
 
 Public Class TrialTests
-    Private Shared Function ValidatedWith(ticks As String) As Boolean
-        Dim addIn As ConnectAPA41 = Start.Word().AddIn
-        If ticks IsNot Nothing Then
-            Directory.CreateDirectory(Folder)
-            File.WriteAllText(Path.Combine(Folder, "GradeAssist41.txt"), ticks)
-        End If
-        addIn.ValidatebyFile()
-        Return addIn.EnableButton(Nothing)
-    End Function
-
     <Fact>
     Public Sub NoTrialFileLeavesItEnabled()
         Assert.True(ValidatedWith(Nothing))

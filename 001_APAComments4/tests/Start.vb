@@ -24,6 +24,18 @@ Module Start
         Return New Host(GetType(ConnectAPA41).Assembly.Location, Paper)
     End Function
 
+    ''' <summary>Runs ValidatebyFile with the trial file holding the ticks, or with no trial file,
+    ''' and tells whether the add-in is then enabled.</summary>
+    Public Function ValidatedWith(ticks As String) As Boolean
+        Dim addIn As ConnectAPA41 = Start.Word().AddIn
+        If ticks IsNot Nothing Then
+            Directory.CreateDirectory(Folder)
+            File.WriteAllText(Path.Combine(Folder, "GradeAssist41.txt"), ticks)
+        End If
+        addIn.ValidatebyFile()
+        Return addIn.EnableButton(Nothing)
+    End Function
+
     ''' <summary>Presses EditComments and, once its dialog is up, does the action on it.</summary>
     Public Sub EditComments(word As Host, action As Action(Of Form))
         Using timer As New Timer With {.Interval = 50}

@@ -67,10 +67,6 @@ Public Class TrialTests
 
     <Fact>
     Public Sub PassedTrialTicksSwitchItOff()
-        Dim addIn As ConnectAPA41 = Start.Word().AddIn
-        Directory.CreateDirectory(Folder)
-        File.WriteAllText(Path.Combine(Folder, "GradeAssist41.txt"), DateTime.Now.AddDays(-1).Ticks.ToString())
-        addIn.ValidatebyFile()
-        Assert.False(addIn.EnableButton(Nothing))
+        Assert.False(ValidatedWith(DateTime.Now.AddDays(-1).Ticks.ToString()))
     End Sub
 End Class
