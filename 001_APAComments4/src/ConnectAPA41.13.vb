@@ -130,7 +130,7 @@ Partial Public Class ConnectAPA41
         objComments = applicationObject.Selection.Comments
         objRange = applicationObject.Selection.Range
         objComments.Add(objRange)
-        applicationObject.Selection.TypeText("When using a" & ChrW(160) & "podcast as a source identify the roles" & ChrW(160) & "in parentheses (e.g.," & ChrW(160) & "Director or Producer) immediately following the each name in the" & ChrW(160) & "author element.")
+        applicationObject.Selection.TypeText("When using" & ChrW(160) & "software as a source identify the form in brackets (e.g.," & ChrW(160) & "[Computer software]) immediately following the title in the" & ChrW(160) & "title element.")
     End Sub
 #End Region
 #Region " Mobile Apps "

@@ -51,7 +51,7 @@ Partial Public Class ConnectAPA41
         'PRESENT PARTICIPLE
         'end ine
         applicationObject.Selection.Comments.Add(applicationObject.Selection.Range)
-        applicationObject.Selection.TypeText("If the regular verb ends in -e remove the -e and add -ing to from the present participle (e.g., fry-frying).")
+        applicationObject.Selection.TypeText("If the regular verb ends in -e remove the -e and add -ing to from the present participle (e.g., make-making).")
     End Sub
     Public Sub vowelconsvowel(ByVal control As Microsoft.Office.Core.IRibbonControl)
         'PRESENT PARTICIPLE
@@ -75,7 +75,7 @@ Partial Public Class ConnectAPA41
         'PRESENT PARTICIPLE
         'vowel consonant vowel unstressed
         applicationObject.Selection.Comments.Add(applicationObject.Selection.Range)
-        applicationObject.Selection.TypeText("If the regular verb of two or more syllables ends in an unstressed consonant-vowel-consonant combination add -ing to form the present participle (e.g., refer-referring).")
+        applicationObject.Selection.TypeText("If the regular verb of two or more syllables ends in an unstressed consonant-vowel-consonant combination add -ing to form the present participle (e.g., visit-visiting).")
     End Sub
     Public Sub PresentPerfectProgressive(ByVal control As Microsoft.Office.Core.IRibbonControl)
         'PRESENT PARTICIPLE

@@ -206,7 +206,7 @@ Partial Public Class ConnectAPA41
 
     Public Sub ReflexiveFirstPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         applicationObject.Selection.Comments.Add(applicationObject.Selection.Range)
-        applicationObject.Selection.TypeText(Text:="Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For third person singular use we-ourselves. The noun and pronoun should be in agreement.")
+        applicationObject.Selection.TypeText(Text:="Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For first person plural use we-ourselves. The noun and pronoun should be in agreement.")
     End Sub
 
     Public Sub ReflexiveSecondPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)

@@ -141,7 +141,7 @@ Partial Public Class ConnectAPA41
     End Sub
     Public Sub ParagraphTypeCompareContrastTransitionSimilarities(ByVal control As Microsoft.Office.Core.IRibbonControl)
         applicationObject.Selection.Comments.Add(applicationObject.Selection.Range)
-        applicationObject.Selection.TypeText("Transitional phrases or words that emphasize similarities (e.g., at the same time, in the same way, and similarly) are effective in classification paragraphs.")
+        applicationObject.Selection.TypeText("Transitional phrases or words that emphasize similarities (e.g., at the same time, in the same way, and similarly) are effective in compare-contrast paragraphs.")
     End Sub
     Public Sub ParagraphTypeCompareContrastTransitionDifferences(ByVal control As Microsoft.Office.Core.IRibbonControl)
         applicationObject.Selection.Comments.Add(applicationObject.Selection.Range)

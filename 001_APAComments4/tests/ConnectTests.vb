@@ -19,12 +19,18 @@ Public Class ConnectTests
         AssertOneComment(word, "The Title", "")
     End Sub
 
-    <Fact>
-    Public Sub FeedbackCommentIsTypedIntoTheNewComment()
+    <Theory>
+    <InlineData("TitleLength", "The title should be 12 words or less (Chapter 2, 2.01, p. 23) (Figure 2.1, p. 41).")>
+    <InlineData("Software", "When using" & ChrW(160) & "software as a source identify the form in brackets (e.g.," & ChrW(160) & "[Computer software]) immediately following the title in the" & ChrW(160) & "title element.")>
+    <InlineData("endine", "If the regular verb ends in -e remove the -e and add -ing to from the present participle (e.g., make-making).")>
+    <InlineData("vowelconsvowelunstressed", "If the regular verb of two or more syllables ends in an unstressed consonant-vowel-consonant combination add -ing to form the present participle (e.g., visit-visiting).")>
+    <InlineData("ReflexiveFirstPersonplural", "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For first person plural use we-ourselves. The noun and pronoun should be in agreement.")>
+    <InlineData("ParagraphTypeCompareContrastTransitionSimilarities", "Transitional phrases or words that emphasize similarities (e.g., at the same time, in the same way, and similarly) are effective in compare-contrast paragraphs.")>
+    Public Sub FeedbackCommentIsTypedIntoTheNewComment(callback As String, text As String)
         Dim word As Host = Start.Word()
         word.SelectText("The Title Of My Paper")
-        Assert.True(word.Click("TitleLength"))
-        AssertOneComment(word, "The Title Of My Paper", "The title should be 12 words or less (Chapter 2, 2.01, p. 23) (Figure 2.1, p. 41).")
+        Assert.True(word.Click(callback))
+        AssertOneComment(word, "The Title Of My Paper", text)
     End Sub
 
     <Fact>

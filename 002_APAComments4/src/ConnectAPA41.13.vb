@@ -77,7 +77,7 @@ Partial Public Class ConnectAPA41
 
     End Sub
     Public Sub Database(ByVal control As Office.IRibbonControl)
-        applicationObject.Selection.Comments.Add(Range:=applicationObject.Selection.Range, Text:="For" & ChrW(160) & "a database record," & ChrW(160) & "identify the" & ChrW(160) & "form in brackets immediately following the title of the data file" & ChrW(160) & "(e.g., [Database record]) in the title element of the reference entry.")
+        applicationObject.Selection.Comments.Add(Range:=applicationObject.Selection.Range, Text:="For" & ChrW(160) & "a database record," & ChrW(160) & "identify the" & ChrW(160) & "form in brackets immediately following the title of the database record" & ChrW(160) & "(e.g., [Database record]) in the title element of the reference entry.")
 
 
     End Sub
@@ -90,7 +90,7 @@ Partial Public Class ConnectAPA41
 
     End Sub
     Public Sub Lecturenotes(ByVal control As Office.IRibbonControl)
-        applicationObject.Selection.Comments.Add(Range:=applicationObject.Selection.Range, Text:="For" & ChrW(160) & "lecture notes," & ChrW(160) & "identify the" & ChrW(160) & "form in brackets immediately following the title" & ChrW(160) & "(e.g., Lecture notes]) in the title element of the reference entry.")
+        applicationObject.Selection.Comments.Add(Range:=applicationObject.Selection.Range, Text:="For" & ChrW(160) & "lecture notes," & ChrW(160) & "identify the" & ChrW(160) & "form in brackets immediately following the title" & ChrW(160) & "(e.g., [Lecture notes]) in the title element of the reference entry.")
 
     End Sub
     Public Sub PowerPointPresentation(ByVal control As Office.IRibbonControl)
@@ -114,7 +114,7 @@ Partial Public Class ConnectAPA41
 
     End Sub
     Public Sub Supplementalmaterial(ByVal control As Office.IRibbonControl)
-        applicationObject.Selection.Comments.Add(Range:=applicationObject.Selection.Range, Text:="For" & ChrW(160) & "supplemental material, identify the" & ChrW(160) & "form in brackets immediately following the title of the" & ChrW(160) & "photograph" & ChrW(160) & "(e.g., [Supplemental material]) in the title element of the reference entry.")
+        applicationObject.Selection.Comments.Add(Range:=applicationObject.Selection.Range, Text:="For" & ChrW(160) & "supplemental material, identify the" & ChrW(160) & "form in brackets immediately following the title of the" & ChrW(160) & "supplemental material" & ChrW(160) & "(e.g., [Supplemental material]) in the title element of the reference entry.")
 
     End Sub
     Public Sub Audio(ByVal control As Office.IRibbonControl)
@@ -233,7 +233,7 @@ Partial Public Class ConnectAPA41
         applicationObject.Selection.Comments.Add(Range:=applicationObject.Selection.Range, Text:="Use brackets to define the form" & ChrW(160) & "(e.g., [Brochure]) immediately following the italicized title of the electronic resource" & ChrW(160) & "in the title element of the reference entry.")
     End Sub
     Public Sub PolicyBriefBrackets(ByVal control As Office.IRibbonControl)
-        applicationObject.Selection.Comments.Add(Range:=applicationObject.Selection.Range, Text:="Use brackets to define the form" & ChrW(160) & "(e.g., [Policy brief] immediately following the italicized title of the electronic resource" & ChrW(160) & "in the title element of the reference entry.")
+        applicationObject.Selection.Comments.Add(Range:=applicationObject.Selection.Range, Text:="Use brackets to define the form" & ChrW(160) & "(e.g., [Policy brief]) immediately following the italicized title of the electronic resource" & ChrW(160) & "in the title element of the reference entry.")
     End Sub
     Public Sub Mobile(ByVal control As Office.IRibbonControl)
         applicationObject.Selection.Comments.Add(Range:=applicationObject.Selection.Range, Text:="Use brackets to define the form" & ChrW(160) & "(e.g., [Mobile application]) immediately following the italicized title of the electronic resource" & ChrW(160) & "in the title element of the reference entry.")

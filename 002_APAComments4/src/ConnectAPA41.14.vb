@@ -82,9 +82,7 @@ Partial Public Class ConnectAPA41
     Public Sub Software(ByVal control As IRibbonControl)
         Dim myComments As Word.Comments = applicationObject.Selection.Comments
         Dim myRange As Word.Range = applicationObject.Selection.Range
-        ' This message is the same string used by AudioPodcast. Editing one does not change the
-        ' other, because each handler holds its own literal.
-        myComments.Add(myRange, "When using a podcast as a source identify the roles in parentheses (e.g., Director or Producer) immediately following the each name in the author element.")
+        myComments.Add(myRange, "When using software as a source identify the form in brackets (e.g., [Computer software]) immediately following the title in the title element.")
     End Sub
 
     Public Sub MobileApp(ByVal control As IRibbonControl)

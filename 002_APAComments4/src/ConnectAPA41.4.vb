@@ -121,7 +121,7 @@ Partial Public Class ConnectAPA41
     End Sub
 
     Public Sub endine(ByVal control As IRibbonControl)
-        applicationObject.Selection.Comments.Add(applicationObject.Selection.Range, "If the regular verb ends in -e remove the -e and add -ing to from the present participle (e.g., fry-frying).")
+        applicationObject.Selection.Comments.Add(applicationObject.Selection.Range, "If the regular verb ends in -e remove the -e and add -ing to from the present participle (e.g., make-making).")
     End Sub
 
     Public Sub vowelconsvowel(ByVal control As IRibbonControl)
@@ -137,7 +137,7 @@ Partial Public Class ConnectAPA41
     End Sub
 
     Public Sub vowelconsvowelunstressed(ByVal control As IRibbonControl)
-        applicationObject.Selection.Comments.Add(applicationObject.Selection.Range, "If the regular verb of two or more syllables ends in an unstressed consonant-vowel-consonant combination add -ing to form the present participle (e.g., refer-referring). ")
+        applicationObject.Selection.Comments.Add(applicationObject.Selection.Range, "If the regular verb of two or more syllables ends in an unstressed consonant-vowel-consonant combination add -ing to form the present participle (e.g., visit-visiting). ")
     End Sub
 
     Public Sub PresentPerfectProgressive(ByVal control As IRibbonControl)

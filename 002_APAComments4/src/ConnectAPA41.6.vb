@@ -180,7 +180,7 @@ Partial Public Class ConnectAPA41
     Public Sub ReflexiveFirstPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim outer As Microsoft.Office.Interop.Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        outer.Add(range, ("Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For third person singular use we-ourselves. The noun and pronoun should be in agreement."))
+        outer.Add(range, ("Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For first person plural use we-ourselves. The noun and pronoun should be in agreement."))
     End Sub
 
     Public Sub ReflexiveSecondPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)

@@ -445,7 +445,7 @@ Partial Public Class ConnectAPA41
 
         objComment = objWordApp.Selection.Comments
         objrange = objWordApp.Selection.Range
-        oText = "Transitional phrases or words that emphasize similarities (e.g., at the same time, in the same way, and similarly) are effective in classification paragraphs."
+        oText = "Transitional phrases or words that emphasize similarities (e.g., at the same time, in the same way, and similarly) are effective in compare-contrast paragraphs."
         objComment.Add(objrange, oText)
     End Sub
 

@@ -23,6 +23,10 @@ Public Class ConnectTests
     <Theory>
     <InlineData("TitleLength", "The title should be 12 words or less (Chapter 2, 2.01, p. 23) (Figure 2.1, p. 41).")>
     <InlineData("transitionComparsion", "Use a transitional expression that communicates comparison here (e.g., 'likewise, similarly, in the same way, in a like manner, etc.'). ")>
+    <InlineData("Software", "When using software as a source identify the form in brackets (e.g., [Computer software]) immediately following the title in the title element.")>
+    <InlineData("endine", "If the regular verb ends in -e remove the -e and add -ing to from the present participle (e.g., make-making).")>
+    <InlineData("vowelconsvowelunstressed", "If the regular verb of two or more syllables ends in an unstressed consonant-vowel-consonant combination add -ing to form the present participle (e.g., visit-visiting). ")>
+    <InlineData("ReflexiveFirstPersonplural", "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For first person plural use we-ourselves. The noun and pronoun should be in agreement.")>
     Public Sub FeedbackCommentIsAddedWithItsText(callback As String, text As String)
         Dim word As Host = Start.Word()
         word.SelectText("The Title Of My Paper")
