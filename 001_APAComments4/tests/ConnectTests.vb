@@ -1,4 +1,3 @@
-Imports System.Drawing
 Imports System.IO
 Imports Xunit
 
@@ -31,18 +30,6 @@ Public Class ConnectTests
         word.SelectText("The Title Of My Paper")
         Assert.True(word.Click(callback))
         AssertOneComment(word, "The Title Of My Paper", text)
-    End Sub
-
-    <Fact>
-    Public Sub EveryCallbackIsNamedByTheRibbon()
-        AssertEveryCallbackIsNamed()
-    End Sub
-
-    <Fact>
-    Public Sub PlaceholderImageLoads()
-        Dim word As Host = Start.Word()
-        Dim image As Bitmap = word.Callback(word.Ribbon.@loadImage, word.Find("GeneralGroup").@image)
-        Assert.Equal(32, image.Width)
     End Sub
 End Class
 
@@ -89,10 +76,5 @@ Public Class TrialTests
     <Fact>
     Public Sub NoTrialFileLeavesItEnabled()
         Assert.True(ValidatedWith(Nothing))
-    End Sub
-
-    <Fact>
-    Public Sub PassedTrialTicksSwitchItOff()
-        Assert.False(ValidatedWith(DateTime.Now.AddDays(-1).Ticks.ToString()))
     End Sub
 End Class

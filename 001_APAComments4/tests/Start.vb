@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports System.IO
 Imports System.Windows.Forms
 
@@ -49,9 +50,26 @@ Module Start
         End Using
     End Sub
 
+
+    ''' <summary>Asserts one comment, anchored on the anchor with the text, and the paper as it was.</summary>
+    Public Sub AssertOneComment(word As Host, anchor As String, text As String)
+        Dim comment = Xunit.Assert.Single(word.App.CommentList)
+        Xunit.Assert.Equal(anchor, Paper.Substring(comment.Scope.Start, comment.Scope.End - comment.Scope.Start))
+        Xunit.Assert.Equal(text, comment.Text)
+        Xunit.Assert.Equal(Paper, word.App.Paper)
+    End Sub
+
+    Public Sub Press(form As Form, button As String)
+        CType(form.Controls(button), Button).PerformClick()
+    End Sub
+End Module
+
+''' <summary>The tests both parts share, run against each part's ConnectAPA41.</summary>
+Partial Public Class ConnectTests
     ''' <summary>Fails when a callback the ribbon names is no method of ConnectAPA41, or when a
     ''' Sub (control As IRibbonControl) of ConnectAPA41 is named by no control.</summary>
-    Public Sub AssertEveryCallbackIsNamed()
+    <Xunit.Fact>
+    Public Sub EveryCallbackIsNamedByTheRibbon()
         Dim word As Host = Start.Word(saved:="Cite" & vbTab & "Citation needed here.")
         Dim named = word.Ribbon.DescendantsAndSelf().Concat(word.Content(word.Find("RootMenu")).Descendants()).
             Attributes().Where(Function(a) a.Name.LocalName Like "on*" OrElse a.Name.LocalName Like "get*" OrElse
@@ -66,15 +84,17 @@ Module Start
         Next
     End Sub
 
-    ''' <summary>Asserts one comment, anchored on the anchor with the text, and the paper as it was.</summary>
-    Public Sub AssertOneComment(word As Host, anchor As String, text As String)
-        Dim comment = Xunit.Assert.Single(word.App.CommentList)
-        Xunit.Assert.Equal(anchor, Paper.Substring(comment.Scope.Start, comment.Scope.End - comment.Scope.Start))
-        Xunit.Assert.Equal(text, comment.Text)
-        Xunit.Assert.Equal(Paper, word.App.Paper)
+    <Xunit.Fact>
+    Public Sub PlaceholderImageLoads()
+        Dim word As Host = Start.Word()
+        Dim image As Bitmap = word.Callback(word.Ribbon.@loadImage, word.Find("GeneralGroup").@image)
+        Xunit.Assert.Equal(32, image.Width)
     End Sub
+End Class
 
-    Public Sub Press(form As Form, button As String)
-        CType(form.Controls(button), Button).PerformClick()
+Partial Public Class TrialTests
+    <Xunit.Fact>
+    Public Sub PassedTrialTicksSwitchItOff()
+        Xunit.Assert.False(ValidatedWith(DateTime.Now.AddDays(-1).Ticks.ToString()))
     End Sub
-End Module
+End Class

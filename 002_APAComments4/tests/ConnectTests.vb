@@ -1,4 +1,3 @@
-Imports System.Drawing
 Imports System.IO
 Imports Xunit
 
@@ -35,18 +34,6 @@ Public Class ConnectTests
     End Sub
 
     <Fact>
-    Public Sub EveryCallbackIsNamedByTheRibbon()
-        AssertEveryCallbackIsNamed()
-    End Sub
-
-    <Fact>
-    Public Sub PlaceholderImageLoads()
-        Dim word As Host = Start.Word()
-        Dim image As Bitmap = word.Callback(word.Ribbon.@loadImage, word.Find("GeneralGroup").@image)
-        Assert.Equal(32, image.Width)
-    End Sub
-
-    <Fact>
     Public Sub SavedCommentIsInsertedFromTheMenu()
         Dim word As Host = Start.Word(saved:="Cite" & vbTab & "Citation needed here.")
         Dim saved As XElement = word.Find("CustomComment0")
@@ -67,10 +54,5 @@ Public Class TrialTests
         Assert.False(addIn.EnableButton(Nothing))
         addIn.ValidatebyFile()
         Assert.True(addIn.EnableButton(Nothing))
-    End Sub
-
-    <Fact>
-    Public Sub PassedTrialTicksSwitchItOff()
-        Assert.False(ValidatedWith(DateTime.Now.AddDays(-1).Ticks.ToString()))
     End Sub
 End Class
