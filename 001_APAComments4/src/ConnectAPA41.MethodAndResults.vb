@@ -7,7 +7,7 @@ Partial Public Class ConnectAPA41
     Implements Office.IRibbonExtensibility
     Implements CustomComments.IComments
 
-#Region "Quick access toolbar methods"
+#Region "Ribbon Callbacks"
 
     Public Sub IntorductionSTructure(ByVal control As Office.IRibbonControl)
 		applicationObject.Selection.Comments.Add(applicationObject.Selection.Range)

@@ -1,5 +1,4 @@
 Partial Public Class ConnectAPA41
-    Inherits Object
     Implements Extensibility.IDTExtensibility2
     Implements Microsoft.Office.Core.IRibbonExtensibility
     Implements CustomComments.IComments

@@ -7,10 +7,6 @@ Partial Public Class ConnectAPA41
     Implements IRibbonExtensibility
     Implements CustomComments.IComments
 
-#Region "IRibbonExtensibility Members"
-
-#End Region
-
 #Region "Ribbon Callbacks"
     ''' <summary>
     ''' Every public Sub in this region is a ribbon onAction callback. Office finds each one by name

@@ -77,7 +77,7 @@ Partial Public Class ConnectAPA41
 
         ' The host must be Word. Any other application object makes this cast throw. The cast
         ' comes after the trial check, which does not use the application.
-        applicationObject = CType(CType(application, Word.Application), Word.Application)
+        applicationObject = CType(application, Word.Application)
         addInInstance = addInInst
     End Sub
 

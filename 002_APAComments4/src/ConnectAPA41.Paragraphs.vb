@@ -16,10 +16,6 @@ Imports System.Resources
 
 Partial Public Class ConnectAPA41 : Implements Extensibility.IDTExtensibility2 : Implements Office.IRibbonExtensibility : Implements CustomComments.IComments
 
-#Region "Local Vars"
-
-#End Region
-
 'Paragraph comments
     Public Sub ParagraphTopicSentenceNeedOne(ByVal control As IRibbonControl)
         ' Each Sub in this class is a ribbon onAction callback. Office finds it by name

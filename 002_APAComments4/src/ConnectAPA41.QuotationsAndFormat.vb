@@ -52,7 +52,7 @@ Partial Public Class ConnectAPA41
 
     End Sub
 
-#Region "163word Quotations"
+#Region "Quotations"
     ''' <summary>
     ''' Fewerthan40 covers quotes under 40 words and Morethan40 covers 40 or more. A quote of
     ''' exactly 40 words therefore belongs with the block-quote message, not this one.

@@ -17,9 +17,6 @@ Imports Office = Microsoft.Office.Core
 Partial Public Class ConnectAPA41
     Implements Extensibility.IDTExtensibility2, IRibbonExtensibility, IComments
 
-#Region "Fields"
-#End Region
-
 #Region "reference comments"
 
 #Region "References Design & Append"

@@ -5,7 +5,6 @@ Imports Office = Microsoft.Office.Core
 Imports Word = Microsoft.Office.Interop.Word
 
 Partial Public Class ConnectAPA41
-    Inherits Object
     Implements Extensibility.IDTExtensibility2, Microsoft.Office.Core.IRibbonExtensibility, CustomComments.IComments
 
 #Region "Respond - Ribbon"

@@ -10,9 +10,6 @@ Partial Public Class ConnectAPA41
     Implements IRibbonExtensibility
     Implements CustomComments.IComments
 
-#Region "Fields"
-#End Region
-
 #Region "Learning Objective 2e common usage errors"
 
     'Grammar
