@@ -237,11 +237,11 @@ Public Partial Class ConnectAPA41
     ''' name. A name with no matching resource gives no stream to build the Bitmap from.
     ''' </summary>
     Public Function LoadImage(ByVal imageName As String) As Bitmap
-        Dim a As Reflection.Assembly = Reflection.Assembly.GetExecutingAssembly()
+        Dim myAssembly As Reflection.Assembly = Reflection.Assembly.GetExecutingAssembly()
 
-        Dim s As IO.Stream = a.GetManifestResourceStream("APAComments4." & imageName)
+        Dim iconStream As IO.Stream = myAssembly.GetManifestResourceStream("APAComments4." & imageName)
 
-        Return New Bitmap(s)
+        Return New Bitmap(iconStream)
     End Function
 
 #Region "APA 4.1"
